@@ -1,0 +1,9 @@
+Public Class FrmAbout
+
+    ''' <summary>
+    ''' Borderless form, so this is its only visible close control.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,25 @@
+Public Class FrmEyePractice
+    ''' <summary>
+    ''' Frame numbers, not rates.
+    ''' </summary>
+    Public AllFPS
+    Public NowFPS
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AxShockwaveFlash1.Movie = Application.StartupPath & "\eeog.swf"
+        AllFPS = AxShockwaveFlash1.TotalFrames
+    End Sub
+    ''' <summary>
+    ''' Polls at the default 100 ms; closes once the playing frame reaches the movie's total frame
+    ''' count.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        NowFPS = AxShockwaveFlash1.FrameNum
+        If NowFPS >= AllFPS Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
