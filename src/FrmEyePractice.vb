@@ -5,7 +5,7 @@ Public Class FrmEyePractice
     Public AllFPS
     Public NowFPS
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.AxShockwaveFlash1.Movie = Application.StartupPath & "\eeog.swf"
+        Me.AxShockwaveFlash1.Movie = IO.Path.Combine(Application.StartupPath, "eeog.swf")
         AllFPS = AxShockwaveFlash1.TotalFrames
     End Sub
     ''' <summary>
