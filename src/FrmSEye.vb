@@ -9,19 +9,19 @@ Public Class FrmSEye
         Rd = Int((5 * Rnd) + 1)
         Select Case Val(Rd)
             Case 1
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\1.png")
+                PictureBox1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "1.png"))
                 Label1.Text = "眼睛累了，多眨眼滋润下吧！"
             Case 2
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\2.png")
+                PictureBox1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "2.png"))
                 Label1.Text = "Come on！跟我一起多眨眼！"
             Case 3
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\3.png")
+                PictureBox1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "3.png"))
                 Label1.Text = "别揉眼睛了，多眨眨吧！"
             Case 4
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\4.png")
+                PictureBox1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "4.png"))
                 Label1.Text = "好视力是革命之本，记得多眨眼哦！"
             Case 5
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\5.png")
+                PictureBox1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "5.png"))
                 Label1.Text = "小明提示您：记得多眨眼哦！"
         End Select
     End Sub
