@@ -1,5 +1,5 @@
 ''' <summary>
-''' One class, so that the forms are made and shown on one thread, one after another.
+''' One class, so that xunit shows the forms one after another, never side by side.
 ''' </summary>
 Public Class JobTests
 
