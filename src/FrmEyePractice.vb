@@ -9,12 +9,13 @@ Public Class FrmEyePractice
         AllFPS = AxShockwaveFlash1.TotalFrames
     End Sub
     ''' <summary>
-    ''' Polls at the default 100 ms; closes once the playing frame reaches the movie's total frame
-    ''' count.
+    ''' Polls at the default 100 ms; closes once the playing frame, counted from zero, reaches the
+    ''' movie's last frame. A frame count still zero (the movie not yet loaded) is read again.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         NowFPS = AxShockwaveFlash1.FrameNum
-        If NowFPS >= AllFPS Then
+        If AllFPS = 0 Then AllFPS = AxShockwaveFlash1.TotalFrames
+        If AllFPS > 0 AndAlso NowFPS >= AllFPS - 1 Then
             Me.Close()
         End If
     End Sub

@@ -1,6 +1,6 @@
 ' Stand-in for AxShockwaveFlashObjects.AxShockwaveFlash, the ActiveX wrapper of the Flash player,
 ' which cannot be had here. It draws nothing: setting Movie reads the SWF header and starts a clock,
-' and FrameNum counts the frames played at the header's rate, up to its frame count.
+' and FrameNum is the zero-based number of the frame playing at the header's rate, up to the last.
 Imports System.ComponentModel
 Imports System.IO
 Imports System.IO.Compression
@@ -46,7 +46,7 @@ Public Class AxShockwaveFlash
 
     Public ReadOnly Property FrameNum As Integer
         Get
-            Return CInt(Math.Min(TotalFrames, Math.Floor(_clock.Elapsed.TotalSeconds * _frameRate)))
+            Return CInt(Math.Min(TotalFrames - 1, Math.Floor(_clock.Elapsed.TotalSeconds * _frameRate)))
         End Get
     End Property
 
