@@ -32,4 +32,8 @@ Public Class FrmSEye
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Me.Close()
     End Sub
+
+    Private Sub FrmSEye_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        PictureBox1.Image.Dispose()
+    End Sub
 End Class
