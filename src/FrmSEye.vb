@@ -7,7 +7,7 @@ Public Class FrmSEye
         Dim Rd As Integer
         ' Rnd is in [0, 1), so this yields 1 to 5; 0.83 gives Int(5.15) = 5.
         Rd = Int((5 * Rnd) + 1)
-        Select Case Val(Rd)
+        Select Case Rd
             Case 1
                 PictureBox1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "1.png"))
                 Label1.Text = "眼睛累了，多眨眼滋润下吧！"
